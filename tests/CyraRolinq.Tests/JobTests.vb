@@ -86,8 +86,8 @@ Public Class JobTests
             older.RecommendationBlends.Add(New RecommendationBlend With {.Sequence = 1, .Cost = 10.25D})
             older.RecommendationBlends.Add(New RecommendationBlend With {.Sequence = 2})
             older.RecommendationBlendActuals.Add(New RecommendationBlendActual With {.Sequence = 3})
-            newer.Recommendation1 = older
-            db.GetTable(Of Recommendation)().InsertOnSubmit(newer)
+            older.Recommendations.Add(newer)
+            db.GetTable(Of Recommendation)().InsertOnSubmit(older)
             db.SubmitChanges()
         End Using
         Assert.Equal(older.RecommendationID, newer.UpdatedRecommendationID)
