@@ -8,40 +8,34 @@ Public Class StandInConnection
     Inherits DbConnection
 
     Private ReadOnly _databaseFile As String
-    Private ReadOnly _inner As New SqliteConnection("Data Source=:memory:")
+    Friend ReadOnly Inner As New SqliteConnection("Data Source=:memory:")
 
     Public Sub New(databaseFile As String)
         _databaseFile = databaseFile
     End Sub
 
-    Friend ReadOnly Property Inner As SqliteConnection
-        Get
-            Return _inner
-        End Get
-    End Property
-
     Public Overrides Sub Open()
         Dim isNew As Boolean = Not File.Exists(_databaseFile)
-        _inner.Open()
-        Using attach As New SqliteCommand("ATTACH DATABASE @file AS dbo", _inner)
+        Inner.Open()
+        Using attach As New SqliteCommand("ATTACH DATABASE @file AS dbo", Inner)
             attach.Parameters.AddWithValue("@file", _databaseFile)
             attach.ExecuteNonQuery()
         End Using
         If isNew Then
             Using reader As New StreamReader(GetType(StandInConnection).Assembly.GetManifestResourceStream("CyraRo.sql")),
-                  schema As New SqliteCommand(reader.ReadToEnd(), _inner)
+                  schema As New SqliteCommand(reader.ReadToEnd(), Inner)
                 schema.ExecuteNonQuery()
             End Using
         End If
     End Sub
 
     Public Overrides Sub Close()
-        _inner.Close()
+        Inner.Close()
     End Sub
 
     Public Overrides ReadOnly Property State As ConnectionState
         Get
-            Return _inner.State
+            Return Inner.State
         End Get
     End Property
 
@@ -68,7 +62,7 @@ Public Class StandInConnection
 
     Public Overrides ReadOnly Property ServerVersion As String
         Get
-            Return _inner.ServerVersion
+            Return Inner.ServerVersion
         End Get
     End Property
 
@@ -77,7 +71,7 @@ Public Class StandInConnection
     End Sub
 
     Protected Overrides Function BeginDbTransaction(isolationLevel As IsolationLevel) As DbTransaction
-        Return New StandInTransaction(Me, _inner.BeginTransaction(isolationLevel))
+        Return New StandInTransaction(Me, Inner.BeginTransaction(isolationLevel))
     End Function
 
     Protected Overrides Function CreateDbCommand() As DbCommand
@@ -85,7 +79,7 @@ Public Class StandInConnection
     End Function
 
     Protected Overrides Sub Dispose(disposing As Boolean)
-        If disposing Then _inner.Dispose()
+        If disposing Then Inner.Dispose()
         MyBase.Dispose(disposing)
     End Sub
 End Class
