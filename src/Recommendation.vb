@@ -569,9 +569,7 @@ Public Class Recommendation
 				Else
 					Me._UpdatedRecommendationID = CType(Nothing,Nullable(Of Integer))
 				End If
-				' The change is reported under the name "Recommendation", so listeners must
-				' match that name rather than the property name.
-				Me.SendPropertyChanged("Recommendation")
+				Me.SendPropertyChanged("Recommendation1")
 			End If
 		End Set
 	End Property
