@@ -28,6 +28,19 @@ Public MustInherit Class DatabaseTest
         Return New LabTest With {.ReportRef = reportRef, .SampleBagRef = "B1", .SampleDate = New Date(2026, 3, 1), .UniqueRefLocal = Guid.NewGuid()}
     End Function
 
+    ''' <summary>
+    ''' Saves a lab test with one analyte result and returns it with its keys filled in.
+    ''' </summary>
+    Protected Function SaveLabTest() As LabTest
+        Dim labTest As LabTest = NewLabTest("R1")
+        labTest.LabTestAnalytes.Add(New LabTestAnalyte With {.Ref_Analyte = NewAnalyte(1)})
+        Using db As DataContext = Open()
+            db.GetTable(Of LabTest)().InsertOnSubmit(labTest)
+            db.SubmitChanges()
+        End Using
+        Return labTest
+    End Function
+
     Protected Shared Function NewEvaluation(id As Integer) As Evaluation
         Return New Evaluation With {.EvaluationID = id, .EvaluationRef = "E" & id, .EvaluationName = "Evaluation " & id, .UpdateVer = Version}
     End Function

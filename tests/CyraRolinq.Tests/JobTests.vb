@@ -214,12 +214,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub ChangingAndRemovingSavedRows()
-        Dim labTest As LabTest = NewLabTest("R1")
-        labTest.LabTestAnalytes.Add(New LabTestAnalyte With {.Ref_Analyte = NewAnalyte(1), .ResultValue = 1})
-        Using db As DataContext = Open()
-            db.GetTable(Of LabTest)().InsertOnSubmit(labTest)
-            db.SubmitChanges()
-        End Using
+        Dim labTest As LabTest = SaveLabTest()
         Dim changed As LabTest
         Using db As DataContext = Open()
             changed = db.GetTable(Of LabTest)().Single()

@@ -8,16 +8,6 @@ Imports Xunit
 Public Class RuleTests
     Inherits DatabaseTest
 
-    Private Function SaveLabTest() As LabTest
-        Dim labTest As LabTest = NewLabTest("R1")
-        labTest.LabTestAnalytes.Add(New LabTestAnalyte With {.Ref_Analyte = NewAnalyte(1)})
-        Using db As DataContext = Open()
-            db.GetTable(Of LabTest)().InsertOnSubmit(labTest)
-            db.SubmitChanges()
-        End Using
-        Return labTest
-    End Function
-
     <Fact>
     Public Sub AStaleCopyCannotBeUpdatedOrDeleted()
         SaveLabTest()
