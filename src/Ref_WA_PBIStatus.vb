@@ -19,7 +19,7 @@ Public Class Ref_WA_PBIStatus
    Private Shared emptyChangingEventArgs As PropertyChangingEventArgs = New PropertyChangingEventArgs(String.Empty)
 
 #Region "Private fields for all columns in table/view"
-   Private _WA_BPIStatusID As Integer
+   Private _WA_PBIStatusID As Integer
    Private _PBI As Nullable(Of Integer)
    Private _Status As String
    Private _LastUpdatedDate As Nullable(Of DateTime)
@@ -33,19 +33,15 @@ Public Class Ref_WA_PBIStatus
 
 #Region "Column Mappings"
 
-   ''' <summary>
-   ''' Storage names the field _WA_BPIStatusID, which is spelled differently from the property. LINQ
-   ''' to SQL finds the field by that exact name, so renaming the field means updating Storage too.
-   ''' </summary>
-   <Column(Storage:="_WA_BPIStatusID", DbType:="Int NOT NULL", IsPrimaryKey:=True)> _
+   <Column(Storage:="_WA_PBIStatusID", DbType:="Int NOT NULL", IsPrimaryKey:=True)> _
    Public Property WA_PBIStatusID() As Integer
       Get
-         Return Me._WA_BPIStatusID
+         Return Me._WA_PBIStatusID
       End Get
       Set(ByVal value As Integer)
-         If ((Me._WA_BPIStatusID = value) = False) Then
+         If ((Me._WA_PBIStatusID = value) = False) Then
             Me.SendPropertyChanging()
-            Me._WA_BPIStatusID = value
+            Me._WA_PBIStatusID = value
             Me.SendPropertyChanged("WA_PBIStatusID")
          End If
       End Set

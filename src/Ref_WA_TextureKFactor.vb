@@ -14,7 +14,7 @@ Public Class Ref_WA_TextureKFactor
    Private Shared emptyChangingEventArgs As PropertyChangingEventArgs = New PropertyChangingEventArgs(String.Empty)
 
 #Region "Private fields for all columns in table/view"
-   Private _WA_lTextureKFactorID As Integer
+   Private _WA_TextureKFactorID As Integer
    Private _SoilTextureID As Integer
    Private _Crit_K As Decimal
    Private _Capital_K As Decimal
@@ -37,15 +37,15 @@ Public Class Ref_WA_TextureKFactor
 
 #Region "Column Mappings"
 
-   <Column(Storage:="_WA_lTextureKFactorID", DbType:="Int NOT NULL", IsPrimaryKey:=True)> _
+   <Column(Storage:="_WA_TextureKFactorID", DbType:="Int NOT NULL", IsPrimaryKey:=True)> _
    Public Property WA_TextureKFactorID() As Integer
       Get
-         Return Me._WA_lTextureKFactorID
+         Return Me._WA_TextureKFactorID
       End Get
       Set(ByVal value As Integer)
-         If ((Me._WA_lTextureKFactorID = value) = False) Then
+         If ((Me._WA_TextureKFactorID = value) = False) Then
             Me.SendPropertyChanging()
-            Me._WA_lTextureKFactorID = value
+            Me._WA_TextureKFactorID = value
             Me.SendPropertyChanged("WA_TextureKFactorID")
          End If
       End Set
