@@ -9,7 +9,7 @@ Partial Public Class Ref_WA_Crop_Price
 	Private Shared emptyChangingEventArgs As Global.System.ComponentModel.PropertyChangingEventArgs = New Global.System.ComponentModel.PropertyChangingEventArgs(String.Empty)
     Private _WA_Crop_PriceID As Integer
 	
-	Private _WA_CropTypeID As Integer
+	Private _RALTEVIABacreCropID As Integer
 	
 	Private _Price As Decimal
 	
@@ -41,17 +41,13 @@ Partial Public Class Ref_WA_Crop_Price
 		End Set
 	End Property
 	
-	''' <summary>
-	''' No column Name is given, so the column is matched by the property name, not by the storage
-	''' field's name; the association below uses that property name as ThisKey.
-	''' </summary>
-	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_WA_CropTypeID", DbType:="Int NOT NULL")>  _
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_RALTEVIABacreCropID", DbType:="Int NOT NULL")>  _
 	Public Property RALTEVIABacreCropID() As Integer
 		Get
-			Return Me._WA_CropTypeID
+			Return Me._RALTEVIABacreCropID
 		End Get
 		Set
-			If ((Me._WA_CropTypeID = value)  _
+			If ((Me._RALTEVIABacreCropID = value)  _
 						= false) Then
 				' Once the crop reference is loaded or assigned, this key cannot be set directly.
 				' Change Ref_RALTEVIABacreCrop instead, which keeps the key and the reference in
@@ -60,7 +56,7 @@ Partial Public Class Ref_WA_Crop_Price
 					Throw New Global.System.Data.Linq.ForeignKeyReferenceAlreadyHasValueException
 				End If
 				Me.SendPropertyChanging
-				Me._WA_CropTypeID = value
+				Me._RALTEVIABacreCropID = value
 				Me.SendPropertyChanged("RALTEVIABacreCropID")
 			End If
 		End Set
@@ -128,11 +124,11 @@ Partial Public Class Ref_WA_Crop_Price
 					value.Ref_WA_Crop_Prices.Add(Me)
 					' The field is written directly because the RALTEVIABacreCropID setter would
 					' throw now that the reference holds a value.
-					Me._WA_CropTypeID = value.RALTEVIABacreCropID
+					Me._RALTEVIABacreCropID = value.RALTEVIABacreCropID
 				Else
 					' Clearing the crop sets the key to 0 rather than null. The column is NOT
 					' NULL, so 0 is what would be stored.
-					Me._WA_CropTypeID = CType(Nothing,Integer)
+					Me._RALTEVIABacreCropID = CType(Nothing,Integer)
 				End If
 				Me.SendPropertyChanged("Ref_RALTEVIABacreCrop")
 			End If
