@@ -565,7 +565,7 @@ Public Class Recommendation
 					value.Recommendations.Add(Me)
 					' This writes the field, not the property. The property setter would throw
 					' here because the reference has just been assigned.
-					Me._UpdatedRecommendationID = CType(value.RecommendationID,Nullable(Of Integer))
+					Me._UpdatedRecommendationID = value.RecommendationID
 				Else
 					Me._UpdatedRecommendationID = CType(Nothing,Nullable(Of Integer))
 				End If
