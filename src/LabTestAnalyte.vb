@@ -251,9 +251,8 @@ Partial Public Class LabTestAnalyte
 			' The setter also runs when the values are equal but the reference was never loaded or
 			' assigned. This makes the first assignment always mark the reference as set and add
 			' this row to the parent's collection.
-			If (((Object.Equals(previousValue, value) = false)  _
-						OrElse (Me._LabTest.HasLoadedOrAssignedValue = false)) _
-						= true) Then
+			If ((Object.Equals(previousValue, value) = false)  _
+						OrElse (Me._LabTest.HasLoadedOrAssignedValue = false)) Then
 				Me.SendPropertyChanging
 				If ((previousValue Is Nothing)  _
 							= false) Then
@@ -286,9 +285,8 @@ Partial Public Class LabTestAnalyte
 		End Get
 		Set
 			Dim previousValue As Ref_Analyte = Me._Ref_Analyte.Entity
-			If (((Object.Equals(previousValue, value) = false)  _
-						OrElse (Me._Ref_Analyte.HasLoadedOrAssignedValue = false)) _
-						= true) Then
+			If ((Object.Equals(previousValue, value) = false)  _
+						OrElse (Me._Ref_Analyte.HasLoadedOrAssignedValue = false)) Then
 				Me.SendPropertyChanging
 				If ((previousValue Is Nothing)  _
 							= false) Then

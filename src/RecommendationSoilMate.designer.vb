@@ -3088,15 +3088,13 @@ Partial Public Class RecommendationSoilMate
 	Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
 	
 	Protected Overridable Sub SendPropertyChanging() 
-		If ((Not (Me.PropertyChangingEvent) Is Nothing)  _
-					= true) Then
+		If (Not (Me.PropertyChangingEvent) Is Nothing) Then
 			RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
 		End If
 	End Sub
 	
 	Protected Overridable Sub SendPropertyChanged(ByVal propertyName As String) 
-		If ((Not (Me.PropertyChangedEvent) Is Nothing)  _
-					= true) Then
+		If (Not (Me.PropertyChangedEvent) Is Nothing) Then
 			RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
 		End If
 	End Sub

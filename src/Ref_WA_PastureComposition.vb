@@ -160,16 +160,14 @@ Public Class Ref_WA_PastureComposition
     End Property
 
     Protected Overridable Sub SendPropertyChanging()
-        If ((Not (Me.PropertyChangingEvent) Is Nothing) _
-                    = True) Then
+        If (Not (Me.PropertyChangingEvent) Is Nothing) Then
             RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
         End If
 
     End Sub
 
     Protected Overridable Sub SendPropertyChanged(ByVal propertyName As [String])
-        If ((Not (Me.PropertyChangedEvent) Is Nothing) _
-                    = True) Then
+        If (Not (Me.PropertyChangedEvent) Is Nothing) Then
             RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
         End If
 
