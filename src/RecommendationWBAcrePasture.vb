@@ -703,9 +703,10 @@ Public Class RecommendationWBAcrePasture
                     ' The new parent's collection and the key are updated together, so the object
                     ' graph and the stored foreign key stay in step before SubmitChanges.
                     value.RecommendationWBAcrePastures.Add(Me)
-                    ' The key is written to the backing field, not through the WA-style ID setter,
-                    ' because that setter throws once the reference holds an assigned value. This
-                    ' also means no separate change event is raised for RecommendationSoilMateID.
+                    ' The key is written to the backing field, not through the
+                    ' RecommendationSoilMateID setter, because that setter throws once the
+                    ' reference holds an assigned value. This also means no separate change event
+                    ' is raised for RecommendationSoilMateID.
                     Me._RecommendationSoilMateID = value.RecommendationSoilMateID
                 Else
                     ' SoilMate's ID is nullable, so clearing the reference stores null. The zone
